@@ -19,8 +19,8 @@ Public Class Flashcard
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim x As Integer
         Dim num As New Random
-        ' Next excludes 33, so x runs 0 to 32; myFlashcard must accept every such index.
-        x = num.Next(0, 33)
+        ' Next excludes 34, so x runs 0 to 33, over the whole deck.
+        x = num.Next(0, 34)
         myFlashcard(x).ShowDialog()
     End Sub
 End Class
