@@ -1,7 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 ''' <summary>
 ''' Runs every test on one thread, where My.Forms keeps the program's default instances, and closes
 ''' the modal screens and message boxes that a click opens, so that the click returns.
