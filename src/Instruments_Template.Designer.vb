@@ -163,7 +163,7 @@ Partial Class Instruments_Template
         Me.Condenser.Name = "Condenser"
         Me.Condenser.Size = New System.Drawing.Size(144, 17)
         Me.Condenser.TabIndex = 19
-        Me.Condenser.Text = "Condenser (Small & Large)"
+        Me.Condenser.Text = "Condenser (Small && Large)"
         Me.Condenser.UseVisualStyleBackColor = True
         '
         'Bib

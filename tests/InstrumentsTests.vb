@@ -24,9 +24,14 @@ Public Class InstrumentsTests
                                     Assert.Equal(expected, Ui.Describe(Ui.Opened.Last()))
                                     box.Checked = False
                                 Next
+                                ' A Space typed on the focused Mirror box (WM_CHAR, as the message loop passes it on) is no mnemonic that ticks Condenser.
+                                Dim checklist = DirectCast(f, DentalHelper.InstrumentsImg)
+                                checklist.Mirror.Focus()
+                                checklist.Mirror.PreProcessMessage(Message.Create(checklist.Mirror.Handle, &H102, New IntPtr(AscW(" "c)), IntPtr.Zero))
+                                Assert.False(checklist.Condenser.Checked)
                                 Dim closed = False
                                 AddHandler f.FormClosing, Sub() closed = True
-                                DirectCast(f, DentalHelper.InstrumentsImg).bClose.PerformClick()
+                                checklist.bClose.PerformClick()
                                 Assert.True(closed)
                             End Sub)
                    Assert.Equal(32, Ui.Opened.Count)
