@@ -1,7 +1,7 @@
 Public Class Form1
     Public ImgShow As Boolean
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
+    Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
         ' Show is modeless, unlike the other screens, so the main menu stays usable while the
         ' about box is open.
         AboutBox1.Show()
@@ -21,7 +21,7 @@ Public Class Form1
     ''' <summary>
     ''' Button1 is the Quit button. End stops the program at once, so no FormClosing handlers run.
     ''' </summary>
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         End
     End Sub
 
