@@ -23,7 +23,7 @@ Public Class Trays
     ''' Clears every instrument box so the Test step starts from an empty tray; unchecking a checked
     ''' box raises its CheckedChanged event.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bReset.Click
+    Private Sub bReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bReset.Click
         EndoExplorer.CheckState = CheckState.Unchecked
         Mirror.CheckState = CheckState.Unchecked
         Gauze.CheckState = CheckState.Unchecked
@@ -65,7 +65,7 @@ Public Class Trays
     ''' ListBoxTray.Text must match one of the four item strings added in the designer; with nothing
     ''' selected no branch runs and Test does nothing.
     ''' </summary>
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestTray.Click
+    Private Sub TestTray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestTray.Click
 
 
         ' Each tray's setup call runs before the tray is passed on, here and in the Show handler.
@@ -88,7 +88,7 @@ Public Class Trays
     ''' <summary>
     ''' Same selection rules as Test, but passes the tray to SetTray instead of compareTray.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowTray.Click
+    Private Sub ShowTray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowTray.Click
 
 
         If (ListBoxTray.Text = "Exam") Then
