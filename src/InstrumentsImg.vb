@@ -1,5 +1,5 @@
 Public Class InstrumentsImg
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub InstrumentsImg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Runs on every load of this form; this class never resets the flag.
         Form1.ImgShow = True
     End Sub

@@ -32,11 +32,7 @@ Public Class Instruments_Template
         If Form1.ImgShow = True And Condenser.CheckState = CheckState.Checked Then CondenserImg.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' The name says bExit but the Handles clause binds it to bClose. The clause, not the method
-    ''' name, decides which button runs it.
-    ''' </summary>
-    Private Sub bExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bClose.Click
+    Private Sub bClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bClose.Click
         Me.Close()
     End Sub
 
@@ -110,7 +106,7 @@ Public Class Instruments_Template
     Private Sub ShowImage_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub Instruments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Instruments_Template_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     End Sub
 
     Private Sub Saliva_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Saliva.CheckedChanged
